@@ -582,7 +582,7 @@ Public Class Form1
     Sub CheckForUpdates()
         ' The request blocks the UI thread, and the form does not respond until the whole response
         ' has been read.
-        Dim webrequest As Net.HttpWebRequest = System.Net.HttpWebRequest.Create("https://updates.example/version.txt?dl=1")
+        Dim webrequest As Net.HttpWebRequest = System.Net.HttpWebRequest.Create(My.Settings.UpdateServer & "version.txt?dl=1")
         Dim webrespone As Net.HttpWebResponse = webrequest.GetResponse
         Dim webSitecode As IO.StreamReader = New IO.StreamReader(webrespone.GetResponseStream())
         Dim update As String = webSitecode.ReadToEnd
@@ -595,7 +595,7 @@ Public Class Form1
             MsgBox("Your Client Is Up To Date!", 0, "Information")
         Else
             MsgBox("Client Not Up To Date, Press OK To Update", 0, "Information")
-            WebBrowser1.Navigate("https://updates.example/GTAV%20Mod%20Control.exe?dl=1")
+            WebBrowser1.Navigate(My.Settings.UpdateServer & "GTAV%20Mod%20Control.exe?dl=1")
         End If
     End Sub
 
@@ -949,7 +949,7 @@ Public Class Form1
             Timer1.Stop()
 
             If ProgressBar1.Value = 100 Then
-                Dim webrequest As Net.HttpWebRequest = System.Net.HttpWebRequest.Create("https://updates.example/version.txt?dl=1")
+                Dim webrequest As Net.HttpWebRequest = System.Net.HttpWebRequest.Create(My.Settings.UpdateServer & "version.txt?dl=1")
                 Dim webrespone As Net.HttpWebResponse = webrequest.GetResponse
                 Dim webSitecode As IO.StreamReader = New IO.StreamReader(webrespone.GetResponseStream())
                 Dim update As String = webSitecode.ReadToEnd
@@ -960,7 +960,7 @@ Public Class Form1
                     Me.Close()
                 Else
                     MsgBox("Client Not Up To Date, Press OK To Update", 0, "Information")
-                    WebBrowser1.Navigate("https://updates.example/GTAV%20Mod%20Control.exe?dl=1")
+                    WebBrowser1.Navigate(My.Settings.UpdateServer & "GTAV%20Mod%20Control.exe?dl=1")
                 End If
             End If
 

@@ -1,0 +1,13 @@
+#!/bin/sh
+# Stand-in for Windows' C:\Users folder, where the program keeps its game folder in
+# C:\Users\ModControlSettings.txt. Under Mono with MONO_IOMAP=all that name is a relative path:
+# reads and writes go to C:/Users/ModControlSettings.txt below the working folder, but File.Exists
+# looks for a file literally named "C:\Users\ModControlSettings.txt" (Form1_Load asks for
+# "C:\users\..."). This makes the folder C:/Users in the given working folder and two links with
+# those literal names to the one file, so every call sees the same file.
+# Usage: stubs/prepare-workdir.sh WORKING-FOLDER
+set -e
+mkdir -p "$1/C:/Users"
+cd "$1"
+ln -sfn C:/Users/ModControlSettings.txt 'C:\Users\ModControlSettings.txt'
+ln -sfn C:/Users/ModControlSettings.txt 'C:\users\ModControlSettings.txt'
