@@ -720,22 +720,22 @@ Public Class Form1
         If (TextBox1.Text = "") Then
             MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
         Else
-            ' Files are moved first with File.Move, then folders with Directory.Move. An exception
-            ' ends the current pass for every item after it, and the catch hides which item
-            ' failed.
-            Try
-                For Each item As String In ListBox2.Items
+            ' Files are moved first with File.Move, then folders with Directory.Move. Each item has
+            ' its own Try, so a folder in the file pass, or a file already moved in the folder
+            ' pass, does not stop the items after it. The catch hides which item failed.
+            For Each item As String In ListBox2.Items
+                Try
                     File.Move(TextBox1.Text + "\" + item, TextBox1.Text + "\Mods Here\" + item)
-                Next
-            Catch ex As Exception
-            End Try
-            Try
-                For Each item As String In ListBox2.Items
+                Catch ex As Exception
+                End Try
+            Next
+            For Each item As String In ListBox2.Items
+                Try
                     Directory.Move(TextBox1.Text + "\" + item, TextBox1.Text + "\Mods Here\" + item)
-                Next
-            Catch ex As Exception
+                Catch ex As Exception
 
-            End Try
+                End Try
+            Next
             ' WinForms timers tick on the UI thread only after this handler returns, so the Clear
             ' calls below still run before any scan adds items.
             Timer2.Start()
