@@ -21,7 +21,6 @@ Public Class Form4
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged
-        My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         If CheckBox1.Checked Then
             Form1.Timer20.Start()
         Else

@@ -4,7 +4,7 @@
 Public Class InstallWindowTests
     Private Shared Function OpenInstallWindow() As GTAV_MOD_CONTROL.Form3
         StartMain().InstallUninstallModsToolStripMenuItem.PerformClick()
-        Pump(300)
+        Settle()
         Return Forms.Form3
     End Function
 
@@ -29,7 +29,7 @@ Public Class InstallWindowTests
                   File.WriteAllText(Path.Combine(pack, "new.asi"), "")
                   install.TextBox1.Text = pack
                   ClickOn(install.Label4)
-                  Pump(600)
+                  Settle()
                   Assert.True(File.Exists(Path.Combine(game, "Mods Here", "new.asi")))
                   Assert.True(Directory.Exists(Path.Combine(game, "Mods Here", "scripts")))
                   Assert.Empty(Directory.GetFileSystemEntries(pack))
@@ -76,7 +76,7 @@ Public Class InstallWindowTests
         RunUi(Sub()
                   Dim game = NewGame("Mods Here/a.asi", "Mods Here/scripts/x.lua", "b.dll", "mymod/", "bink2w64.dll", "x64/")
                   Dim install = OpenInstallWindow()
-                  Dim texts = Answer(Sub() ClickOn(install.Label6), 1000)
+                  Dim texts = Answer(Sub() ClickOn(install.Label6))
                   Assert.Equal("Uninstalled", texts.First())
                   Assert.Empty(Directory.GetFileSystemEntries(Path.Combine(game, "Mods Here")))
                   Assert.Equal({"bink2w64.dll", "Mods Here", "x64"}, Directory.GetFileSystemEntries(game).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(s) s).ToArray())

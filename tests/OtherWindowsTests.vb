@@ -12,7 +12,7 @@ Public Class OtherWindowsTests
                   Answer(Sub() main.Show())
                   Forms.Form2.TextBox1.Text = game & "\"
                   ClickOn(Forms.Form2.Label4)
-                  Pump(600)
+                  Settle()
                   Assert.Equal(game, File.ReadAllText(SettingsFile))
                   Assert.True(main.Visible)
                   Assert.False(Forms.Form2.Visible)
@@ -42,7 +42,7 @@ Public Class OtherWindowsTests
                   File.Copy("/bin/sleep", game5, True)
                   Try
                       Process.Start(game5, "30")
-                      Pump(1000)
+                      If expectClosed Then PumpUntil(Function() main.IsDisposed) Else Pump(1000)
                       Assert.Equal(expectClosed, main.IsDisposed)
                   Finally
                       EndGta5()

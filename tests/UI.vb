@@ -84,9 +84,42 @@ Module UI
     Function StartMain() As GTAV_MOD_CONTROL.Form1
         Dim main As GTAV_MOD_CONTROL.Form1 = Forms.Form1
         main.Show()
-        Pump(600)
+        Settle()
         Return main
     End Function
+
+    ''' <summary>
+    ''' Pumps messages until the open windows, their lists and text boxes have not changed for half a
+    ''' second (at most ten seconds), so that the timers that fill the lists have done their work.
+    ''' </summary>
+    Sub Settle()
+        Dim last As String = Nothing
+        Dim stableSince As Date = Date.Now
+        Dim deadline As Date = Date.Now.AddSeconds(10)
+        While Date.Now < deadline AndAlso (Date.Now - stableSince).TotalMilliseconds < 500
+            Pump(5)
+            Dim current = String.Join("|", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & f.Visible & Describe(f)))
+            If current <> last Then
+                last = current
+                stableSince = Date.Now
+            End If
+        End While
+    End Sub
+
+    Private Function Describe(parent As Control) As String
+        Return String.Concat(parent.Controls.Cast(Of Control).Select(
+            Function(c) If(TypeOf c Is ListBox, String.Join(",", CType(c, ListBox).Items.Cast(Of Object)), If(TypeOf c Is TextBox, c.Text, "")) & ";" & Describe(c)))
+    End Function
+
+    ''' <summary>
+    ''' Pumps messages until the condition holds, for at most ten seconds.
+    ''' </summary>
+    Sub PumpUntil(condition As Func(Of Boolean))
+        Dim deadline As Date = Date.Now.AddSeconds(10)
+        While Date.Now < deadline AndAlso Not condition()
+            Pump(20)
+        End While
+    End Sub
 
     Sub Pump(milliseconds As Integer)
         Dim until As Date = Date.Now.AddMilliseconds(milliseconds)
@@ -111,7 +144,7 @@ Module UI
     ''' Runs the action, closes every message box and folder dialog it opens, and returns the
     ''' message boxes' texts in order.
     ''' </summary>
-    Function Answer(action As Action, Optional milliseconds As Integer = 400) As List(Of String)
+    Function Answer(action As Action) As List(Of String)
         Dim texts As New List(Of String)
         Dim closer As New Timer With {.Interval = 50}
         AddHandler closer.Tick,
@@ -128,7 +161,7 @@ Module UI
             End Sub
         closer.Start()
         action()
-        Pump(milliseconds)
+        Settle()
         closer.Dispose()
         Return texts
     End Function

@@ -54,7 +54,8 @@ Public Class UpdateAndLaunchTests
                   File.Copy(RepoFile("stubs/GTAVLauncher.exe"), Path.Combine(game, "GTAVLauncher.exe"))
                   Dim main = StartMain()
                   Try
-                      Assert.Empty(Answer(Sub() ClickOn(main.Label10), 1000))
+                      Assert.Empty(Answer(Sub() ClickOn(main.Label10)))
+                      PumpUntil(Function() Process.GetProcessesByName("GTA5").Any())
                       Assert.NotEmpty(Process.GetProcessesByName("GTA5"))
                   Finally
                       EndGta5()
