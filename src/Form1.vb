@@ -202,9 +202,9 @@ Public Class Form1
 
     Private Sub Timer11_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer11.Tick
         Try
-            ' Never stopped, so the holding folder is recreated within about 100 ms (the default
-            ' interval) whenever it goes missing.
-            If (Directory.Exists(TextBox1.Text + "\Mods Here")) Then
+            ' Never stopped, so once a game folder is known the holding folder is recreated within
+            ' about 100 ms (the default interval) whenever it goes missing.
+            If (TextBox1.Text = "" OrElse Directory.Exists(TextBox1.Text + "\Mods Here")) Then
             Else
                 Directory.CreateDirectory(TextBox1.Text + "\Mods Here")
             End If
@@ -586,12 +586,13 @@ Public Class Form1
         Dim webrespone As Net.HttpWebResponse = webrequest.GetResponse
         Dim webSitecode As IO.StreamReader = New IO.StreamReader(webrespone.GetResponseStream())
         Dim update As String = webSitecode.ReadToEnd
+        webSitecode.Close()
         ' The same literal is repeated in Timer25_Tick, so both must change together and match the
         ' version text the server returns.
         Dim versionstring As String = "2.1"
-        ' This is a substring test, so any response containing "2.1" counts as current. For
-        ' example, "2.10" or "12.1" also pass.
-        If update.Contains(versionstring) Then
+        ' The whole response, less surrounding white space, must equal it: "2.10" or "12.1" is
+        ' not current.
+        If update.Trim() = versionstring Then
             MsgBox("Your Client Is Up To Date!", 0, "Information")
         Else
             MsgBox("Client Not Up To Date, Press OK To Update", 0, "Information")
@@ -882,17 +883,24 @@ Public Class Form1
             Dim ListBoxSelect As String = ListBox1.SelectedItem
             Dim dllName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
 
-            ' The lists change before the move, as in Label8_Click. File.Move takes only files,
-            ' and the scripts folder is moved by the step below.
+            ' The lists change only after a move succeeds, and a failed move shows a message that
+            ' names the item, as in Label8_Click. File.Move takes only files, and the scripts
+            ' folder is moved by the step below.
             Try
+                File.Move(TextBox1.Text + "\Mods Here\" + ListBoxSelect, TextBox1.Text + "\" + ListBoxSelect)
                 ListBox1.Items.Remove(dllName)
                 ListBox2.Items.Add(dllName)
-                File.Move(TextBox1.Text + "\Mods Here\" + ListBoxSelect, TextBox1.Text + "\" + ListBoxSelect)
             Catch ex As Exception
-
+                If (ListBoxSelect <> "scripts") Then MsgBox("Failed To Move " & ListBoxSelect, 0, "Error")
             End Try
             If (ListBoxSelect = "scripts") Then
-                Directory.Move(TextBox1.Text + "\Mods Here\scripts", TextBox1.Text + "\scripts")
+                Try
+                    Directory.Move(TextBox1.Text + "\Mods Here\scripts", TextBox1.Text + "\scripts")
+                    ListBox1.Items.Remove(dllName)
+                    ListBox2.Items.Add(dllName)
+                Catch ex As Exception
+                    MsgBox("Failed To Move " & ListBoxSelect, 0, "Error")
+                End Try
             End If
         End If
     End Sub
@@ -943,18 +951,20 @@ Public Class Form1
 
     Private Sub Timer25_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer25.Tick
 
-        ' Every tick is a no-op until the bar reads 100. Stopping Timer1 freezes TextBox1 at its
-        ' current path.
+        ' Every tick is a no-op until the bar reads 100; then the check runs once. Stopping Timer1
+        ' freezes TextBox1 at its current path.
         If ProgressBar1.Value = 100 Then
             Timer1.Stop()
+            Timer25.Stop()
 
             If ProgressBar1.Value = 100 Then
                 Dim webrequest As Net.HttpWebRequest = System.Net.HttpWebRequest.Create(My.Settings.UpdateServer & "version.txt?dl=1")
                 Dim webrespone As Net.HttpWebResponse = webrequest.GetResponse
                 Dim webSitecode As IO.StreamReader = New IO.StreamReader(webrespone.GetResponseStream())
                 Dim update As String = webSitecode.ReadToEnd
+                webSitecode.Close()
                 Dim versionstring As String = "2.1"
-                If update.Contains(versionstring) Then
+                If update.Trim() = versionstring Then
                     MsgBox("Your Client Is Up To Date!", 0, "Information")
                     ' Unlike CheckForUpdates, an up-to-date answer here closes the main window.
                     Me.Close()

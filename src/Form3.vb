@@ -110,15 +110,14 @@ Public Class Form3
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim LastValue As Integer = 0
-        ' One Try wraps this whole loop, so the first name with no such folder ends it. The loop
-        ' below still tries every name.
-        Try
-            For Each item As String In Me.ListBox1.Items
+        ' Each name has its own Try, so a name with no such folder does not end the loop.
+        For Each item As String In Me.ListBox1.Items
+            Try
                 IO.Directory.Delete(Form1.TextBox1.Text & "\Mods Here\" & item, True)
                 LastValue = 1
-            Next
-        Catch ex As Exception
-        End Try
+            Catch ex As Exception
+            End Try
+        Next
         ' Each delete has its own Try so a missing file or folder does not skip the other three
         ' attempts or the next name.
         For Each item As String In Me.ListBox1.Items
@@ -139,9 +138,10 @@ Public Class Form3
             End Try
         Next
         ListBox1.Items.Clear()
-        ' Stopping here makes each start of Timer2 run a single pass. Timer3 starts it again while
-        ' the list holds names.
+        ' Stopping both here makes each start of Timer2 run a single pass, so the list refilled
+        ' below is not uninstalled again.
         Timer2.Stop()
+        Timer3.Stop()
         Timer1.Stop()
         Form1.ListBox2.Items.Clear()
         Form1.ListBox1.Items.Clear()
@@ -163,8 +163,8 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Started together with Timer2 and never stopped here. Each tick (default interval) starts
-    ''' another uninstall-all pass whenever ListBox1 is not empty.
+    ''' Started together with Timer2, which stops it after its pass. Until then each tick (default
+    ''' interval) starts Timer2 whenever ListBox1 is not empty.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         Dim ItemCount As Integer
@@ -371,9 +371,13 @@ Public Class Form3
             Dim fi As IO.FileInfo
             For Each fi In aryFi
                 Dim destPath As String = IO.Path.Combine(Form1.TextBox1.Text & "\Mods Here\", fi.Name)
-                ' File.Move raises an error if the destination already holds that name. Nothing
-                ' catches it here, so the remaining files and all folders stay where they are.
-                IO.File.Move(fi.FullName, destPath)
+                ' File.Move raises an error if the destination already holds that name. The
+                ' message names that file, and the remaining files and folders still move.
+                Try
+                    IO.File.Move(fi.FullName, destPath)
+                Catch ex As Exception
+                    MsgBox("Failed To Move " & fi.Name, 0, "Error")
+                End Try
 
                 ' The list is rebuilt from Form1's lists after every single move, not once at the
                 ' end.
@@ -417,13 +421,18 @@ Public Class Form3
                 Next
             Next
             ' Folders are moved only after all files. Directory.Move requires the source and "Mods
-            ' Here" to be on the same volume and the target name to be free.
+            ' Here" to be on the same volume and the target name to be free; else the message names
+            ' the folder.
             Dim di1 As New IO.DirectoryInfo(TextBox1.Text & "\")
             Dim aryDi1 As IO.DirectoryInfo() = di1.GetDirectories()
             Dim dii As IO.DirectoryInfo
             For Each dii In aryDi1
                 Dim destpath As String = IO.Path.Combine(Form1.TextBox1.Text & "\Mods Here\", dii.Name)
-                IO.Directory.Move(dii.FullName, destpath)
+                Try
+                    IO.Directory.Move(dii.FullName, destpath)
+                Catch ex As Exception
+                    MsgBox("Failed To Move " & dii.Name, 0, "Error")
+                End Try
                 ListBox1.Items.Clear()
                 Timer2.Stop()
                 Timer1.Stop()

@@ -39,6 +39,19 @@ Public Class InstallWindowTests
     End Sub
 
     <Fact>
+    Sub InstallOfATakenNameSaysSoAndMovesTheRest()
+        RunUi(Sub()
+                  Dim game = NewGame("Mods Here/a.asi", "pack/a.asi", "pack/z.asi", "pack/sub/")
+                  Dim install = OpenInstallWindow()
+                  install.TextBox1.Text = Path.Combine(game, "pack")
+                  Assert.Equal({"Failed To Move a.asi"}, Answer(Sub() ClickOn(install.Label4)))
+                  Assert.True(File.Exists(Path.Combine(game, "pack", "a.asi")))
+                  Assert.True(File.Exists(Path.Combine(game, "Mods Here", "z.asi")))
+                  Assert.True(Directory.Exists(Path.Combine(game, "Mods Here", "sub")))
+              End Sub)
+    End Sub
+
+    <Fact>
     Sub InstallWithoutFolderAsksForOne()
         RunUi(Sub()
                   NewGame()
@@ -80,6 +93,20 @@ Public Class InstallWindowTests
                   Assert.Equal("Uninstalled", texts.First())
                   Assert.Empty(Directory.GetFileSystemEntries(Path.Combine(game, "Mods Here")))
                   Assert.Equal({"bink2w64.dll", "Mods Here", "x64"}, Directory.GetFileSystemEntries(game).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(s) s).ToArray())
+              End Sub)
+    End Sub
+
+    <Fact>
+    Sub UninstallAllRunsOnceSoALaterInstallStays()
+        RunUi(Sub()
+                  Dim game = NewGame("Mods Here/a.asi")
+                  Dim install = OpenInstallWindow()
+                  Assert.Equal({"Uninstalled"}, Answer(Sub() ClickOn(install.Label6)))
+                  Dim pack = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "pack-" & Guid.NewGuid().ToString("N"))).FullName
+                  File.WriteAllText(Path.Combine(pack, "new.asi"), "")
+                  install.TextBox1.Text = pack
+                  Assert.Empty(Answer(Sub() ClickOn(install.Label4)))
+                  Assert.True(File.Exists(Path.Combine(game, "Mods Here", "new.asi")))
               End Sub)
     End Sub
 

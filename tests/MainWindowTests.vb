@@ -125,6 +125,18 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Sub EnableSelectedScriptsAlreadyInTheGameSaysItFailed()
+        RunUi(Sub()
+                  Dim game = NewGame("Mods Here/scripts/x.lua", "scripts/y.lua")
+                  Dim main = StartMain()
+                  main.ListBox1.SelectedItem = "scripts"
+                  Assert.Equal({"Failed To Move scripts"}, Answer(Sub() ClickOn(main.Label9)))
+                  Assert.True(File.Exists(Path.Combine(game, "Mods Here", "scripts", "x.lua")))
+                  Assert.Equal({"scripts"}, Items(main.ListBox1))
+              End Sub)
+    End Sub
+
+    <Fact>
     Sub DisableSelectedMovesTheChosenMod()
         RunUi(Sub()
                   Dim game = NewGame("a.asi", "mymod/x.txt", "Mods Here/")
