@@ -27,7 +27,7 @@ Partial Class Form1
         Me.ListBox1 = New System.Windows.Forms.ListBox()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.OptionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GTAVDirevtoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GTAVDirectoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InstallUninstallModsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ConfigEditorToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CheckForUpdatesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -149,7 +149,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsToolStripMenuItem, Me.GTAVDirevtoryToolStripMenuItem, Me.InstallUninstallModsToolStripMenuItem, Me.ConfigEditorToolStripMenuItem, Me.CheckForUpdatesToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OptionsToolStripMenuItem, Me.GTAVDirectoryToolStripMenuItem, Me.InstallUninstallModsToolStripMenuItem, Me.ConfigEditorToolStripMenuItem, Me.CheckForUpdatesToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 65)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(732, 24)
@@ -162,11 +162,11 @@ Partial Class Form1
         Me.OptionsToolStripMenuItem.Size = New System.Drawing.Size(61, 20)
         Me.OptionsToolStripMenuItem.Text = "Options"
         '
-        'GTAVDirevtoryToolStripMenuItem
+        'GTAVDirectoryToolStripMenuItem
         '
-        Me.GTAVDirevtoryToolStripMenuItem.Name = "GTAVDirevtoryToolStripMenuItem"
-        Me.GTAVDirevtoryToolStripMenuItem.Size = New System.Drawing.Size(103, 20)
-        Me.GTAVDirevtoryToolStripMenuItem.Text = "GTA V Directory"
+        Me.GTAVDirectoryToolStripMenuItem.Name = "GTAVDirectoryToolStripMenuItem"
+        Me.GTAVDirectoryToolStripMenuItem.Size = New System.Drawing.Size(103, 20)
+        Me.GTAVDirectoryToolStripMenuItem.Text = "GTA V Directory"
         '
         'InstallUninstallModsToolStripMenuItem
         '
@@ -876,7 +876,7 @@ Partial Class Form1
     End Sub
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents GTAVDirevtoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GTAVDirectoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
     Friend WithEvents Timer1 As System.Windows.Forms.Timer

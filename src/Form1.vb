@@ -14,7 +14,7 @@ Public Class Form1
     Dim Y As Integer
 
    
-    Private Sub GTAVDirevtoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GTAVDirevtoryToolStripMenuItem.Click
+    Private Sub GTAVDirectoryToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GTAVDirectoryToolStripMenuItem.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         Form2.Show()
     End Sub
@@ -583,8 +583,8 @@ Public Class Form1
         ' The request blocks the UI thread, and the form does not respond until the whole response
         ' has been read.
         Dim webrequest As Net.HttpWebRequest = System.Net.HttpWebRequest.Create(My.Settings.UpdateServer & "version.txt?dl=1")
-        Dim webrespone As Net.HttpWebResponse = webrequest.GetResponse
-        Dim webSitecode As IO.StreamReader = New IO.StreamReader(webrespone.GetResponseStream())
+        Dim webresponse As Net.HttpWebResponse = webrequest.GetResponse
+        Dim webSitecode As IO.StreamReader = New IO.StreamReader(webresponse.GetResponseStream())
         Dim update As String = webSitecode.ReadToEnd
         webSitecode.Close()
         ' The same literal is repeated in Timer25_Tick, so both must change together and match the
@@ -959,8 +959,8 @@ Public Class Form1
 
             If ProgressBar1.Value = 100 Then
                 Dim webrequest As Net.HttpWebRequest = System.Net.HttpWebRequest.Create(My.Settings.UpdateServer & "version.txt?dl=1")
-                Dim webrespone As Net.HttpWebResponse = webrequest.GetResponse
-                Dim webSitecode As IO.StreamReader = New IO.StreamReader(webrespone.GetResponseStream())
+                Dim webresponse As Net.HttpWebResponse = webrequest.GetResponse
+                Dim webSitecode As IO.StreamReader = New IO.StreamReader(webresponse.GetResponseStream())
                 Dim update As String = webSitecode.ReadToEnd
                 webSitecode.Close()
                 Dim versionstring As String = "2.1"

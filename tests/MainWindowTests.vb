@@ -170,7 +170,7 @@ Public Class MainWindowTests
         RunUi(Sub()
                   NewGame()
                   Dim main = StartMain()
-                  main.GTAVDirevtoryToolStripMenuItem.PerformClick()
+                  main.GTAVDirectoryToolStripMenuItem.PerformClick()
                   ClickOn(main.Label13)
                   Assert.True(main.IsDisposed)
                   Assert.Empty(Application.OpenForms)

@@ -25,7 +25,7 @@ Public Class OtherWindowsTests
     Sub SavingNoGameFolderAsksForIt()
         RunUi(Sub()
                   Dim game = NewGame()
-                  StartMain().GTAVDirevtoryToolStripMenuItem.PerformClick()
+                  StartMain().GTAVDirectoryToolStripMenuItem.PerformClick()
                   Assert.Equal({"You Have To Select The Path To Your GTA V Directory"}, Answer(Sub() ClickOn(Forms.Form2.Label4)))
                   Assert.Equal(game, File.ReadAllText(SettingsFile))
               End Sub)
