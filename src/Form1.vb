@@ -25,8 +25,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            Dim savedPath = My.Computer.FileSystem.ReadAllText("C:\Users\ModControlSettings.txt")
-            TextBox1.Text = savedPath
+            TextBox1.Text = My.Computer.FileSystem.ReadAllText("C:\Users\ModControlSettings.txt")
         Catch ex As Exception
 
         End Try
@@ -78,8 +77,8 @@ Public Class Form1
         Try
             ' Top level only, so .dll files in subfolders are not listed. Timer4 then strips the
             ' game's own libraries from the list.
-            Dim filesxd As String() = Directory.GetFiles(TextBox1.Text, "*.dll", SearchOption.TopDirectoryOnly)
-            For Each filePath In filesxd
+            Dim files As String() = Directory.GetFiles(TextBox1.Text, "*.dll", SearchOption.TopDirectoryOnly)
+            For Each filePath In files
                 Dim fileName As String = Path.GetFileName(filePath)
                 ListBox2.Items.Add(fileName)
                 Timer3.Stop()
@@ -112,8 +111,8 @@ Public Class Form1
         Try
             ' Adds to the same list as Timer3, and Timer4 removes the excluded .asi name
             ' afterwards.
-            Dim filesxd As String() = Directory.GetFiles(TextBox1.Text, "*.asi", SearchOption.TopDirectoryOnly)
-            For Each filePath In filesxd
+            Dim files As String() = Directory.GetFiles(TextBox1.Text, "*.asi", SearchOption.TopDirectoryOnly)
+            For Each filePath In files
                 Dim fileName As String = Path.GetFileName(filePath)
                 ListBox2.Items.Add(fileName)
                 Timer5.Stop()
@@ -145,9 +144,9 @@ Public Class Form1
         Try
             ' Only subfolders whose names begin with "s" are listed, for example "scripts". The
             ' match ignores case on Windows. Other folders in the holding folder do not appear.
-            Dim filesxd() As String = Directory.GetDirectories(TextBox1.Text + "\Mods Here", "s*")
+            Dim directories() As String = Directory.GetDirectories(TextBox1.Text + "\Mods Here", "s*")
             Dim directoryName As String
-            For Each directoryName In filesxd
+            For Each directoryName In directories
                 Dim Folder As String = Path.GetFileName(directoryName)
                 ListBox1.Items.Add(Folder)
                 Timer9.Stop()
@@ -159,9 +158,9 @@ Public Class Form1
 
     Private Sub Timer10_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer10.Tick
         Try
-            Dim filesxd() As String = Directory.GetDirectories(TextBox1.Text)
+            Dim directories() As String = Directory.GetDirectories(TextBox1.Text)
             Dim directoryName As String
-            For Each directoryName In filesxd
+            For Each directoryName In directories
                 Dim Folder As String = Path.GetFileName(directoryName)
                 ListBox2.Items.Add(Folder)
                 ' Removal runs after each Add, so these folder names, including the holding folder
