@@ -38,7 +38,7 @@ Public Class Form1
         If (File.Exists("C:\users\ModControlSettings.txt")) Then
         Else
             Me.Hide()
-            MsgBox("Welcome To Simple Mod Control, Please Start By Selecting Your GTA V Directory", 0, "Information")
+            MsgBox("Welcome To Simple Mod Control, Please Start By Selecting Your GTA V Directory", MsgBoxStyle.OkOnly, "Information")
             Form2.Show()
             Timer23.Start()
         End If
@@ -177,7 +177,7 @@ Public Class Form1
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA V Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA V Directory", MsgBoxStyle.OkOnly, "Error")
         End If
         Try
             Directory.Move(TextBox1.Text + "\scripts", TextBox1.Text + "\Mods Here\scripts")
@@ -219,7 +219,7 @@ Public Class Form1
 
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
 
             Try
@@ -260,7 +260,7 @@ Public Class Form1
 
     Private Sub PictureBox8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA V Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA V Directory", MsgBoxStyle.OkOnly, "Error")
         End If
         Try
             Directory.Move(TextBox1.Text + "\scripts", TextBox1.Text + "\Mods Here\scripts")
@@ -301,12 +301,12 @@ Public Class Form1
    
     Private Sub PictureBox12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             Try
                 System.Diagnostics.Process.Start(TextBox1.Text + "\GTAVLauncher.exe")
             Catch ex As Exception
-                MsgBox("Failed To Launch, Make Sure You Select Your GTA V Directory!", 0, "Error")
+                MsgBox("Failed To Launch, Make Sure You Select Your GTA V Directory!", MsgBoxStyle.OkOnly, "Error")
             End Try
         End If
 
@@ -331,7 +331,7 @@ Public Class Form1
     'Moving from listbox2 (enabled mods) to listbox1 (disabled mods), directory/file
     Private Sub PictureBox14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
 
             Dim ListBoxSelect As String = ListBox2.SelectedItem
@@ -343,7 +343,7 @@ Public Class Form1
                 ListBox1.Items.Add(dllName)
                 Directory.Move(TextBox1.Text + "\" + ListBoxSelect, TextBox1.Text + "\Mods Here\" + ListBoxSelect)
             Catch ex As Exception
-                MsgBox("Failed To Move " & ListBoxSelect, 0, "Error")
+                MsgBox("Failed To Move " & ListBoxSelect, MsgBoxStyle.OkOnly, "Error")
             End Try
 
             Try
@@ -380,7 +380,7 @@ Public Class Form1
     'moving from listbox1 to listbox2
     Private Sub PictureBox18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             Dim ListBoxSelect As String = ListBox1.SelectedItem
             Dim dllName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
@@ -417,7 +417,7 @@ Public Class Form1
     'enable all
     Private Sub PictureBox23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             Try
                 Dim ModDirectory As New DirectoryInfo(TextBox1.Text + "\Mods Here")
@@ -428,7 +428,7 @@ Public Class Form1
                 Timer9.Start()
                 Timer10.Start()
             Catch ex As Exception
-                MsgBox("Failed To Mod The Game", 0, "Error")
+                MsgBox("Failed To Mod The Game", MsgBoxStyle.OkOnly, "Error")
 
             End Try
             ListBox2.Items.Clear()
@@ -455,7 +455,7 @@ Public Class Form1
     'disableall
     Private Sub PictureBox26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             Try
                 For Each item As String In ListBox2.Items
@@ -592,9 +592,9 @@ Public Class Form1
         ' The whole response, less surrounding white space, must equal it: "2.10" or "12.1" is
         ' not current.
         If update.Trim() = versionstring Then
-            MsgBox("Your Client Is Up To Date!", 0, "Information")
+            MsgBox("Your Client Is Up To Date!", MsgBoxStyle.OkOnly, "Information")
         Else
-            MsgBox("Client Not Up To Date, Press OK To Update", 0, "Information")
+            MsgBox("Client Not Up To Date, Press OK To Update", MsgBoxStyle.OkOnly, "Information")
             WebBrowser1.Navigate(My.Settings.UpdateServer & "GTAV%20Mod%20Control.exe?dl=1")
         End If
     End Sub
@@ -611,7 +611,7 @@ Public Class Form1
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         ' Form7 opens only once a game path is known.
         If (TextBox1.Text = "") Then
-            MsgBox("Please Select Your GTA 5 Directory Before Proceeding", 0, "Information")
+            MsgBox("Please Select Your GTA 5 Directory Before Proceeding", MsgBoxStyle.OkOnly, "Information")
         Else
             Form7.Show()
         End If
@@ -686,7 +686,7 @@ Public Class Form1
     Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             ' The rescan timers start only when MoveAllItemsTo returns without error. The lists
             ' are cleared either way, so after a failure they stay empty until Reload.
@@ -699,7 +699,7 @@ Public Class Form1
                 Timer9.Start()
                 Timer10.Start()
             Catch ex As Exception
-                MsgBox("Failed To Mod The Game", 0, "Error")
+                MsgBox("Failed To Mod The Game", MsgBoxStyle.OkOnly, "Error")
 
             End Try
             ListBox2.Items.Clear()
@@ -718,7 +718,7 @@ Public Class Form1
     Private Sub Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label5.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             ' Files are moved first with File.Move, then folders with Directory.Move. Each item has
             ' its own Try, so a folder in the file pass, or a file already moved in the folder
@@ -759,7 +759,7 @@ Public Class Form1
     Private Sub Label6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label6.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
 
             ' The folder and the loader file are moved in separate try blocks, so one move can
@@ -795,7 +795,7 @@ Public Class Form1
     Private Sub Label7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label7.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA V Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA V Directory", MsgBoxStyle.OkOnly, "Error")
             ' Returning here means no path is ever built from an empty game folder.
             Exit Sub
         End If
@@ -832,7 +832,7 @@ Public Class Form1
     Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label8.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
 
             Dim ListBoxSelect As String = ListBox2.SelectedItem
@@ -848,7 +848,7 @@ Public Class Form1
                 ListBox1.Items.Add(dllName)
                 Directory.Move(TextBox1.Text + "\" + ListBoxSelect, TextBox1.Text + "\Mods Here\" + ListBoxSelect)
             Catch ex As Exception
-                MsgBox("Failed To Move " & ListBoxSelect, 0, "Error")
+                MsgBox("Failed To Move " & ListBoxSelect, MsgBoxStyle.OkOnly, "Error")
             End Try
 
             Try
@@ -877,7 +877,7 @@ Public Class Form1
     Private Sub Label9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label9.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             Dim ListBoxSelect As String = ListBox1.SelectedItem
             Dim dllName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
@@ -890,7 +890,7 @@ Public Class Form1
                 ListBox1.Items.Remove(dllName)
                 ListBox2.Items.Add(dllName)
             Catch ex As Exception
-                If (ListBoxSelect <> "scripts") Then MsgBox("Failed To Move " & ListBoxSelect, 0, "Error")
+                If (ListBoxSelect <> "scripts") Then MsgBox("Failed To Move " & ListBoxSelect, MsgBoxStyle.OkOnly, "Error")
             End Try
             If (ListBoxSelect = "scripts") Then
                 Try
@@ -898,7 +898,7 @@ Public Class Form1
                     ListBox1.Items.Remove(dllName)
                     ListBox2.Items.Add(dllName)
                 Catch ex As Exception
-                    MsgBox("Failed To Move " & ListBoxSelect, 0, "Error")
+                    MsgBox("Failed To Move " & ListBoxSelect, MsgBoxStyle.OkOnly, "Error")
                 End Try
             End If
         End If
@@ -915,13 +915,13 @@ Public Class Form1
     Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label10.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         If (TextBox1.Text = "") Then
-            MsgBox("You Have To Select The Path To Your GTA 5 Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             ' Any start failure, including a missing launcher file, shows the same message.
             Try
                 System.Diagnostics.Process.Start(TextBox1.Text + "\GTAVLauncher.exe")
             Catch ex As Exception
-                MsgBox("Failed To Launch, Make Sure You Select Your GTA V Directory!", 0, "Error")
+                MsgBox("Failed To Launch, Make Sure You Select Your GTA V Directory!", MsgBoxStyle.OkOnly, "Error")
             End Try
         End If
 
@@ -964,11 +964,11 @@ Public Class Form1
                 webSitecode.Close()
                 Dim versionstring As String = "2.1"
                 If update.Trim() = versionstring Then
-                    MsgBox("Your Client Is Up To Date!", 0, "Information")
+                    MsgBox("Your Client Is Up To Date!", MsgBoxStyle.OkOnly, "Information")
                     ' Unlike CheckForUpdates, an up-to-date answer here closes the main window.
                     Me.Close()
                 Else
-                    MsgBox("Client Not Up To Date, Press OK To Update", 0, "Information")
+                    MsgBox("Client Not Up To Date, Press OK To Update", MsgBoxStyle.OkOnly, "Information")
                     WebBrowser1.Navigate(My.Settings.UpdateServer & "GTAV%20Mod%20Control.exe?dl=1")
                 End If
             End If

@@ -36,7 +36,7 @@ Public Class Form2
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         If TextBox1.Text = "" Then
-            MsgBox("You Have To Select The Path To Your GTA V Directory", 0, "Error")
+            MsgBox("You Have To Select The Path To Your GTA V Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             Dim GamePath As String = TextBox1.Text.TrimEnd("\"c)
             IO.File.WriteAllText("C:\Users\ModControlSettings.txt", GamePath)

@@ -192,7 +192,7 @@ Public Class Form3
             TextBox3.Text = Text.Substring(Text.Length - 3)
         End If
         If TextBox1.Text = "" Then
-            MsgBox("Looks Like You Forgot To Browse For A Folder With Mods!", 0, "Error")
+            MsgBox("Looks Like You Forgot To Browse For A Folder With Mods!", MsgBoxStyle.OkOnly, "Error")
         Else
             Dim di As New IO.DirectoryInfo(TextBox1.Text & "\")
             Dim aryFi As IO.FileInfo() = di.GetFiles()
@@ -364,7 +364,7 @@ Public Class Form3
         ' This runs after the two boxes above are set. With empty text TextBox2 becomes "" and
         ' TextBox3 keeps its old value.
         If TextBox1.Text = "" Then
-            MsgBox("Looks Like You Forgot To Browse For A Folder With Mods!", 0, "Error")
+            MsgBox("Looks Like You Forgot To Browse For A Folder With Mods!", MsgBoxStyle.OkOnly, "Error")
         Else
             Dim di As New IO.DirectoryInfo(TextBox1.Text & "\")
             Dim aryFi As IO.FileInfo() = di.GetFiles()
@@ -376,7 +376,7 @@ Public Class Form3
                 Try
                     IO.File.Move(fi.FullName, destPath)
                 Catch ex As Exception
-                    MsgBox("Failed To Move " & fi.Name, 0, "Error")
+                    MsgBox("Failed To Move " & fi.Name, MsgBoxStyle.OkOnly, "Error")
                 End Try
 
                 ' The list is rebuilt from Form1's lists after every single move, not once at the
@@ -431,7 +431,7 @@ Public Class Form3
                 Try
                     IO.Directory.Move(dii.FullName, destpath)
                 Catch ex As Exception
-                    MsgBox("Failed To Move " & dii.Name, 0, "Error")
+                    MsgBox("Failed To Move " & dii.Name, MsgBoxStyle.OkOnly, "Error")
                 End Try
                 ListBox1.Items.Clear()
                 Timer2.Stop()

@@ -25,7 +25,7 @@ Public Class Form7
             MsgBox("You Have To Select A File Before Proceeding", MsgBoxStyle.OkOnly, "Information")
         Else
             IO.File.WriteAllText(Form1.TextBox1.Text & "\" & CStr(ListBox1.SelectedItem), TextBox1.Text)
-            MsgBox("Saved", 0, "Information")
+            MsgBox("Saved", MsgBoxStyle.OkOnly, "Information")
         End If
     End Sub
 
