@@ -57,7 +57,7 @@ Public Class Form3
     End Sub
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
         Dim SelectedItem As String
-        SelectedItem = CStr(ListBox1.SelectedItem)
+        SelectedItem = ListBox1.SelectedItem
         Dim LastValue As Integer = 0
         Try
             For Each item As String In Me.ListBox1.Items
@@ -167,29 +167,20 @@ Public Class Form3
     ''' interval) starts Timer2 whenever ListBox1 is not empty.
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
-        Dim ItemCount As Integer
-        ItemCount = ListBox1.Items.Count
-        If ItemCount = 0 Then
+        If ListBox1.Items.Count = 0 Then
         Else
             Timer2.Start()
         End If
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs)
-        Dim FileName = IO.Path.GetFileName(TextBox1.Text)
         FolderBrowserDialog1.ShowDialog()
         TextBox1.Text = FolderBrowserDialog1.SelectedPath
     End Sub
     Private Sub Button4_Click(sender As Object, e As EventArgs)
-        Dim NameofFolder As String
-        Dim InstallLocation As String
-        Dim Text As String
-        NameofFolder = TextBox1.Text
-        InstallLocation = IO.Path.GetFileName(TextBox1.Text)
-        TextBox2.Text = InstallLocation
-        Text = NameofFolder
-        If Text.Length >= 3 Then
-            TextBox3.Text = Text.Substring(Text.Length - 3)
+        TextBox2.Text = IO.Path.GetFileName(TextBox1.Text)
+        If TextBox1.Text.Length >= 3 Then
+            TextBox3.Text = TextBox1.Text.Substring(TextBox1.Text.Length - 3)
         End If
         If TextBox1.Text = "" Then
             MsgBox("Looks Like You Forgot To Browse For A Folder With Mods!", MsgBoxStyle.OkOnly, "Error")
@@ -324,7 +315,6 @@ Public Class Form3
     ''' </summary>
     Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
-        Dim FileName = IO.Path.GetFileName(TextBox1.Text)
         FolderBrowserDialog1.ShowDialog()
         TextBox1.Text = FolderBrowserDialog1.SelectedPath
     End Sub
@@ -347,19 +337,13 @@ Public Class Form3
     ''' </summary>
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
-        Dim NameofFolder As String
-        Dim InstallLocation As String
-        Dim Text As String
-        NameofFolder = TextBox1.Text
         ' GetFileName gives the last path part, e.g. "C:\Mods\Pack1" gives "Pack1". A path ending
         ' in "\" gives "".
-        InstallLocation = IO.Path.GetFileName(TextBox1.Text)
-        TextBox2.Text = InstallLocation
-        Text = NameofFolder
+        TextBox2.Text = IO.Path.GetFileName(TextBox1.Text)
         ' Substring would fail with a negative start on text shorter than 3. "C:\Mods\Pack1" puts
         ' "ck1" in TextBox3.
-        If Text.Length >= 3 Then
-            TextBox3.Text = Text.Substring(Text.Length - 3)
+        If TextBox1.Text.Length >= 3 Then
+            TextBox3.Text = TextBox1.Text.Substring(TextBox1.Text.Length - 3)
         End If
         ' This runs after the two boxes above are set. With empty text TextBox2 becomes "" and
         ' TextBox3 keeps its old value.
@@ -494,7 +478,7 @@ Public Class Form3
     Private Sub Label5_Click(sender As Object, e As EventArgs) Handles Label5.Click
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         Dim SelectedItem As String
-        SelectedItem = CStr(ListBox1.SelectedItem)
+        SelectedItem = ListBox1.SelectedItem
         Dim LastValue As Integer = 0
         ' SelectedIndex is -1 when nothing is selected. The guard returns before any delete is
         ' tried.

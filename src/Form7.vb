@@ -16,7 +16,7 @@ Public Class Form7
     End Sub
 
     Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox1.SelectedIndexChanged
-        TextBox1.Text = IO.File.ReadAllText(Form1.TextBox1.Text & "\" & CStr(ListBox1.SelectedItem))
+        TextBox1.Text = IO.File.ReadAllText(Form1.TextBox1.Text & "\" & ListBox1.SelectedItem)
     End Sub
 
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
@@ -24,7 +24,7 @@ Public Class Form7
         If ListBox1.SelectedIndex < 0 Then
             MsgBox("You Have To Select A File Before Proceeding", MsgBoxStyle.OkOnly, "Information")
         Else
-            IO.File.WriteAllText(Form1.TextBox1.Text & "\" & CStr(ListBox1.SelectedItem), TextBox1.Text)
+            IO.File.WriteAllText(Form1.TextBox1.Text & "\" & ListBox1.SelectedItem, TextBox1.Text)
             MsgBox("Saved", MsgBoxStyle.OkOnly, "Information")
         End If
     End Sub
