@@ -58,18 +58,18 @@ Public Class Form3
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs)
         Dim SelectedItem As String
         SelectedItem = ListBox1.SelectedItem
-        Dim LastValue As Integer = 0
+        Dim Deleted As Integer = 0
         Try
             For Each item As String In Me.ListBox1.Items
                 IO.Directory.Delete(Form1.TextBox1.Text & "\Mods Here\" & SelectedItem, True)
-                LastValue = 1
+                Deleted = 1
             Next
         Catch ex As Exception
         End Try
         Try
             For Each item As String In Me.ListBox1.Items
                 IO.Directory.Delete(Form1.TextBox1.Text & "\" & SelectedItem, True)
-                LastValue = 1
+                Deleted = 1
             Next
         Catch ex As Exception
         End Try
@@ -77,7 +77,7 @@ Public Class Form3
             For Each item As String In Me.ListBox1.Items
                 IO.File.Delete(Form1.TextBox1.Text & "\" & SelectedItem)
                 IO.File.Delete(Form1.TextBox1.Text & "\Mods Here\" & SelectedItem)
-                LastValue = 1
+                Deleted = 1
             Next
         Catch ex As Exception
         End Try
@@ -90,12 +90,12 @@ Public Class Form3
         Form1.Timer10.Start()
         Timer1.Start()
         ListBox1.Items.Clear()
-        If LastValue = 1 Then
+        If Deleted = 1 Then
             MsgBox("Uninstalled", MsgBoxStyle.OkOnly, "Information")
         Else
             MsgBox("One Or More Files / Directories Were Not Deleted", MsgBoxStyle.OkOnly)
         End If
-        LastValue = 0
+        Deleted = 0
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs)
@@ -109,12 +109,12 @@ Public Class Form3
     ''' take the whole folder contents.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Dim LastValue As Integer = 0
+        Dim Deleted As Integer = 0
         ' Each name has its own Try, so a name with no such folder does not end the loop.
         For Each item As String In Me.ListBox1.Items
             Try
                 IO.Directory.Delete(Form1.TextBox1.Text & "\Mods Here\" & item, True)
-                LastValue = 1
+                Deleted = 1
             Catch ex As Exception
             End Try
         Next
@@ -123,17 +123,17 @@ Public Class Form3
         For Each item As String In Me.ListBox1.Items
             Try
                 IO.File.Delete(Form1.TextBox1.Text & "\" & item)
-                LastValue = 1
+                Deleted = 1
             Catch ex As Exception
             End Try
             Try
                 IO.File.Delete(Form1.TextBox1.Text & "\Mods Here\" & item)
-                LastValue = 1
+                Deleted = 1
             Catch ex As Exception
             End Try
             Try
                 IO.Directory.Delete(Form1.TextBox1.Text & "\" & item, True)
-                LastValue = 1
+                Deleted = 1
             Catch ex As Exception
             End Try
         Next
@@ -154,12 +154,12 @@ Public Class Form3
         ' refill comes after the Clear.
         Timer1.Start()
         ListBox1.Items.Clear()
-        If LastValue = 1 Then
+        If Deleted = 1 Then
             MsgBox("Uninstalled", MsgBoxStyle.OkOnly, "Information")
         Else
             MsgBox("One Or More Files / Directories Were Not Deleted", MsgBoxStyle.OkOnly)
         End If
-        LastValue = 0
+        Deleted = 0
     End Sub
 
     ''' <summary>
@@ -479,7 +479,7 @@ Public Class Form3
         My.Computer.Audio.Play(My.Resources.press, AudioPlayMode.Background)
         Dim SelectedItem As String
         SelectedItem = ListBox1.SelectedItem
-        Dim LastValue As Integer = 0
+        Dim Deleted As Integer = 0
         ' SelectedIndex is -1 when nothing is selected. The guard returns before any delete is
         ' tried.
         If ListBox1.SelectedIndex < 0 Then
@@ -491,14 +491,14 @@ Public Class Form3
         Try
             For Each item As String In Me.ListBox1.Items
                 IO.Directory.Delete(Form1.TextBox1.Text & "\Mods Here\" & SelectedItem, True)
-                LastValue = 1
+                Deleted = 1
             Next
         Catch ex As Exception
         End Try
         Try
             For Each item As String In Me.ListBox1.Items
                 IO.Directory.Delete(Form1.TextBox1.Text & "\" & SelectedItem, True)
-                LastValue = 1
+                Deleted = 1
             Next
         Catch ex As Exception
         End Try
@@ -506,7 +506,7 @@ Public Class Form3
             For Each item As String In Me.ListBox1.Items
                 IO.File.Delete(Form1.TextBox1.Text & "\" & SelectedItem)
                 IO.File.Delete(Form1.TextBox1.Text & "\Mods Here\" & SelectedItem)
-                LastValue = 1
+                Deleted = 1
             Next
         Catch ex As Exception
         End Try
@@ -520,12 +520,12 @@ Public Class Form3
         ' Timer1 refills this list only after this handler returns, so the Clear below runs first.
         Timer1.Start()
         ListBox1.Items.Clear()
-        If LastValue = 1 Then
+        If Deleted = 1 Then
             MsgBox("Uninstalled", MsgBoxStyle.OkOnly, "Information")
         Else
             MsgBox("One Or More Files / Directories Were Not Deleted", MsgBoxStyle.OkOnly)
         End If
-        LastValue = 0
+        Deleted = 0
     End Sub
 
     Private Sub Label4_MouseLeave(sender As Object, e As EventArgs) Handles Label4.MouseLeave
