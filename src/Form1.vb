@@ -335,12 +335,12 @@ Public Class Form1
         Else
 
             Dim ListBoxSelect As String = ListBox2.SelectedItem
-            Dim dllName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
+            Dim modName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
 
             Try
                 Timer2.Stop()
-                ListBox2.Items.Remove(dllName)
-                ListBox1.Items.Add(dllName)
+                ListBox2.Items.Remove(modName)
+                ListBox1.Items.Add(modName)
                 Directory.Move(TextBox1.Text + "\" + ListBoxSelect, TextBox1.Text + "\Mods Here\" + ListBoxSelect)
             Catch ex As Exception
                 MsgBox("Failed To Move " & ListBoxSelect, MsgBoxStyle.OkOnly, "Error")
@@ -383,11 +383,11 @@ Public Class Form1
             MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             Dim ListBoxSelect As String = ListBox1.SelectedItem
-            Dim dllName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
+            Dim modName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
 
             Try
-                ListBox1.Items.Remove(dllName)
-                ListBox2.Items.Add(dllName)
+                ListBox1.Items.Remove(modName)
+                ListBox2.Items.Add(modName)
                 File.Move(TextBox1.Text + "\Mods Here\" + ListBoxSelect, TextBox1.Text + "\" + ListBoxSelect)
             Catch ex As Exception
 
@@ -838,14 +838,14 @@ Public Class Form1
             Dim ListBoxSelect As String = ListBox2.SelectedItem
             ' GetFileName of the joined path returns the selected name itself. For example,
             ' "C:\Game\Mods Here\example.asi" gives "example.asi".
-            Dim dllName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
+            Dim modName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
 
             Try
                 ' Both lists change before the move, so a failed move still shows the item as
                 ' disabled until the next reload. The message names the item that failed.
                 Timer2.Stop()
-                ListBox2.Items.Remove(dllName)
-                ListBox1.Items.Add(dllName)
+                ListBox2.Items.Remove(modName)
+                ListBox1.Items.Add(modName)
                 Directory.Move(TextBox1.Text + "\" + ListBoxSelect, TextBox1.Text + "\Mods Here\" + ListBoxSelect)
             Catch ex As Exception
                 MsgBox("Failed To Move " & ListBoxSelect, MsgBoxStyle.OkOnly, "Error")
@@ -880,23 +880,23 @@ Public Class Form1
             MsgBox("You Have To Select The Path To Your GTA 5 Directory", MsgBoxStyle.OkOnly, "Error")
         Else
             Dim ListBoxSelect As String = ListBox1.SelectedItem
-            Dim dllName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
+            Dim modName As String = Path.GetFileName(TextBox1.Text + "\Mods Here\" + ListBoxSelect)
 
             ' The lists change only after a move succeeds, and a failed move shows a message that
             ' names the item, as in Label8_Click. File.Move takes only files, and the scripts
             ' folder is moved by the step below.
             Try
                 File.Move(TextBox1.Text + "\Mods Here\" + ListBoxSelect, TextBox1.Text + "\" + ListBoxSelect)
-                ListBox1.Items.Remove(dllName)
-                ListBox2.Items.Add(dllName)
+                ListBox1.Items.Remove(modName)
+                ListBox2.Items.Add(modName)
             Catch ex As Exception
                 If (ListBoxSelect <> "scripts") Then MsgBox("Failed To Move " & ListBoxSelect, MsgBoxStyle.OkOnly, "Error")
             End Try
             If (ListBoxSelect = "scripts") Then
                 Try
                     Directory.Move(TextBox1.Text + "\Mods Here\scripts", TextBox1.Text + "\scripts")
-                    ListBox1.Items.Remove(dllName)
-                    ListBox2.Items.Add(dllName)
+                    ListBox1.Items.Remove(modName)
+                    ListBox2.Items.Add(modName)
                 Catch ex As Exception
                     MsgBox("Failed To Move " & ListBoxSelect, MsgBoxStyle.OkOnly, "Error")
                 End Try
