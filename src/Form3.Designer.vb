@@ -61,7 +61,7 @@ Partial Class Form3
         '
         'Timer1
         '
-        Me.Timer1.Interval = 1
+        Me.Timer1.Interval = 150
         '
         'Timer2
         '

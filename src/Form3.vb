@@ -20,7 +20,9 @@ Public Class Form3
         Timer1.Start()
     End Sub
     ''' <summary>
-    ''' Copies the names from Form1.ListBox1 and then Form1.ListBox2 into this list.
+    ''' Copies the names from Form1.ListBox1 and then Form1.ListBox2 into this list. Its interval
+    ''' (150 ms) is longer than that of Form1's scan timers, so after a refill is started the copy
+    ''' comes once they have all listed their names.
     ''' </summary>
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         For Each s As String In Form1.ListBox1.Items

@@ -85,14 +85,18 @@ Public Class InstallWindowTests
     End Sub
 
     <Fact>
-    Sub UninstallAllDeletesEveryListedModButTheGameFiles()
+    Sub UninstallAllAfterAnInstallDeletesEveryListedModButTheGameFiles()
         RunUi(Sub()
                   Dim game = NewGame("Mods Here/a.asi", "Mods Here/scripts/x.lua", "b.dll", "mymod/", "bink2w64.dll", "x64/")
                   Dim install = OpenInstallWindow()
-                  Dim texts = Answer(Sub() ClickOn(install.Label6))
-                  Assert.Equal("Uninstalled", texts.First())
+                  Dim pack = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "pack-" & Guid.NewGuid().ToString("N"))).FullName
+                  File.WriteAllText(Path.Combine(pack, "c.asi"), "")
+                  install.TextBox1.Text = pack
+                  Answer(Sub() ClickOn(install.Label4))
+                  Assert.Equal({"Uninstalled"}, Answer(Sub() ClickOn(install.Label6)))
                   Assert.Empty(Directory.GetFileSystemEntries(Path.Combine(game, "Mods Here")))
                   Assert.Equal({"bink2w64.dll", "Mods Here", "x64"}, Directory.GetFileSystemEntries(game).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(s) s).ToArray())
+                  Assert.Empty(Items(install.ListBox1))
               End Sub)
     End Sub
 
